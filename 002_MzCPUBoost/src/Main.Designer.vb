@@ -30,7 +30,6 @@ Partial Class Main
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.ClientSize = New System.Drawing.Size(156, 0)
         Me.ControlBox = False
-        Me.Enabled = False
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -39,7 +38,6 @@ Partial Class Main
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.Text = "Gartalin Ultimate Tools Closer"
-        Me.WindowState = System.Windows.Forms.FormWindowState.Minimized
         Me.ResumeLayout(False)
 
     End Sub
