@@ -8,6 +8,56 @@ Partial Public Class Main
 #Region "Network Subroutines"
 
     ''' <summary>
+    ''' Records in NETWORK_LOAD_VALS, in the order Apply_Network_Tweaks compares them, whether each
+    ''' setting is on. A setting that Apply_Network_Tweaks removes when off counts as on while its
+    ''' value is there.
+    ''' </summary>
+    Private Sub Load_Network_Tweaks()
+        Dim read As String = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows\PSched", "NonBestEffortLimit", "")
+        KryptonCheckBox24.Checked = read <> ""
+        If read <> "" Then KryptonNumericUpDown11.Value = CInt(read)
+        NETWORK_LOAD_VALS(1) = CBool(KryptonCheckBox24.CheckState)
+
+        read = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Tcpip\Parameters", "TcpWindowSize", "")
+        KryptonCheckBox44.Checked = read <> ""
+        If read <> "" Then KryptonNumericUpDown6.Value = CInt(read)
+        NETWORK_LOAD_VALS(2) = CBool(KryptonCheckBox44.CheckState)
+        ' Sets the enabled states before KryptonCheckBox42 is read, so that box keeps what it loads.
+        KryptonCheckBox44_CheckedChanged()
+
+        read = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Tcpip\Parameters", "GlobalMaxTcpWindowSize", "")
+        KryptonCheckBox42.Checked = read <> ""
+        NETWORK_LOAD_VALS(3) = CBool(KryptonCheckBox42.CheckState)
+
+        KryptonCheckBox40.Checked = Get_CTCP_State()
+        NETWORK_LOAD_VALS(4) = CBool(KryptonCheckBox40.CheckState)
+
+        read = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Tcpip\Parameters", "EnableWsd", "")
+        kryptonCheckBox51.Checked = read = "0"
+        NETWORK_LOAD_VALS(5) = CBool(kryptonCheckBox51.CheckState)
+
+        read = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Tcpip\Parameters", "EnableDCA", "")
+        KryptonCheckBox38.Checked = read = "1"
+        NETWORK_LOAD_VALS(6) = CBool(KryptonCheckBox38.CheckState)
+
+        read = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Tcpip\Parameters", "EnableTCPA", "")
+        KryptonCheckBox32.Checked = read = "1"
+        NETWORK_LOAD_VALS(7) = CBool(KryptonCheckBox32.CheckState)
+
+        read = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Tcpip\Parameters", "DefaultTTL", "")
+        kryptonCheckBox58.Checked = read = "64"
+        NETWORK_LOAD_VALS(8) = CBool(kryptonCheckBox58.CheckState)
+
+        read = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Dnscache\Parameters", "NegativeCacheTime", "")
+        KryptonCheckBox39.Checked = read = "0"
+        NETWORK_LOAD_VALS(9) = CBool(KryptonCheckBox39.CheckState)
+
+        read = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Tcpip\ServiceProvider", "LocalPriority", "")
+        KryptonCheckBox25.Checked = read = "4"
+        NETWORK_LOAD_VALS(10) = CBool(KryptonCheckBox25.CheckState)
+    End Sub
+
+    ''' <summary>
     ''' Each block writes only when its box differs from the state stored in NETWORK_LOAD_VALS at
     ''' load, or, for the two numeric settings, when net_txtbxs marks the number as edited;
     ''' untouched settings keep their registry values.

@@ -372,4 +372,25 @@ Partial Public Class Main
         ' network array.
         SYS_SECURITY_LOAD_VALS(8) = CBool(KryptonCheckBox83.CheckState)
     End Sub
+
+    ''' <summary>
+    ''' Writes what Load_System_Security_Tweaks reads, for the boxes that differ from their loaded
+    ''' state: on writes DWORD 1, off deletes the value.
+    ''' </summary>
+    Sub Apply_System_Security_Tweaks()
+        Dim boxes() As KryptonCheckBox = {KryptonCheckBox75, KryptonCheckBox79, KryptonCheckBox81, KryptonCheckBox76, KryptonCheckBox77, KryptonCheckBox80, KryptonCheckBox82, KryptonCheckBox83}
+        Dim keys() As String = {"Software\Microsoft\Windows\CurrentVersion\Policies\System", "Software\Microsoft\Windows\CurrentVersion\Policies\System", "Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "Software\Policies\Microsoft\Windows\System", "Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "Software\Microsoft\Windows\CurrentVersion\Policies\Explorer"}
+        Dim names() As String = {"DisableTaskMgr", "DisableRegistryTools", "NoControlPanel", "DisableCMD", "NoWinKeys", "NoDesktop", "NoViewContextMenu", "NoFolderOptions"}
+        For i As Integer = 0 To boxes.Length - 1
+            If boxes(i).Checked <> SYS_SECURITY_LOAD_VALS(i + 1) Then
+                If boxes(i).Checked Then
+                    My.Computer.Registry.SetValue("HKEY_CURRENT_USER\" & keys(i), names(i), "1", RegistryValueKind.DWord)
+                Else
+                    Using subkey As RegistryKey = My.Computer.Registry.CurrentUser.OpenSubKey(keys(i), True)
+                        subkey.DeleteValue(names(i), False)
+                    End Using
+                End If
+            End If
+        Next
+    End Sub
 End Class

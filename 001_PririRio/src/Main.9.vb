@@ -252,7 +252,7 @@ Partial Public Class Main
             KryptonCheckBox80.Text = Node("ws7").InnerText
             KryptonCheckBox82.Text = Node("ws8").InnerText
             KryptonCheckBox83.Text = Node("ws9").InnerText
-            KryptonCheckBox83.Text = Node("uac").InnerText
+            UAC_Button.Text = Node("uac").InnerText
 
             Mz_Utilities_Button.Text = Node("mzut").InnerText
             KryptonLinkLabel2.Text = Node("mz1").InnerText
