@@ -70,3 +70,31 @@ Public MustInherit Class Program_Test
     End Sub
 
 End Class
+
+''' <summary>
+''' While it lives, answers every message box that opens with the answer given, and counts them.
+''' </summary>
+Public Class Message_Box_Answerer
+    Implements IDisposable
+
+    Public ReadOnly Answered As New List(Of Form)
+    Private ReadOnly watch As New System.Windows.Forms.Timer With {.Interval = 50}
+
+    Public Sub New(answer As DialogResult)
+        AddHandler watch.Tick,
+            Sub()
+                For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If box.GetType().Name = "MessageBoxForm" AndAlso Not Answered.Contains(box) Then
+                        Answered.Add(box)
+                        box.DialogResult = answer
+                    End If
+                Next
+            End Sub
+        watch.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        watch.Dispose()
+    End Sub
+
+End Class

@@ -49,7 +49,7 @@ Partial Public Class Main
         KryptonCheckButton1.PerformClick()
     End Sub
 
-    Private Sub me_shown()
+    Private Sub me_shown() Handles Me.Shown
 
         Dim formval As Integer
 

@@ -242,10 +242,9 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' This handler has no Handles clause and no event parameters, so it runs only where it is
-    ''' called directly.
+    ''' This handler has no event parameters, so Load_Network_Tweaks can also call it directly.
     ''' </summary>
-    Private Sub KryptonCheckBox44_CheckedChanged()
+    Private Sub KryptonCheckBox44_CheckedChanged() Handles KryptonCheckBox44.CheckedChanged
         If KryptonCheckBox44.Checked = True Then
             KryptonNumericUpDown6.Enabled = True
             KryptonCheckBox42.Enabled = True
@@ -338,7 +337,7 @@ Partial Public Class Main
         Catch : End Try
 
     End Sub
-    Public Sub Apply_Firefox_Tweaks()
+    Public Sub Apply_Firefox_Tweaks() Handles KryptonButton7.Click
 
 ' Retry loops back to check again and Cancel leaves without touching any file, so files are
 ' changed only when no firefox process is found.

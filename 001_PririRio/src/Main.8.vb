@@ -90,7 +90,7 @@ Partial Public Class Main
     ''' The clicked item's caption is stored unchanged as the theme value for every tool in the
     ''' suite, so all tools share one theme. Registry.SetValue creates the key if it is missing.
     ''' </summary>
-    Private Sub Change_Theme(ByVal sender As System.Windows.Forms.ToolStripMenuItem, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub Change_Theme(ByVal sender As System.Windows.Forms.ToolStripMenuItem, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles GuageToolStripMenuItem.DropDownItemClicked
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools", "PririRio_Theme", e.ClickedItem.Text)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools", "MzUltimateBooster_Theme", e.ClickedItem.Text)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools", "MzCPUAccelerator_Theme", e.ClickedItem.Text)
@@ -152,7 +152,7 @@ Partial Public Class Main
     ''' Language is updated before Load_Translation runs, and the same value is saved for every tool
     ''' in the suite.
     ''' </summary>
-    Private Sub LanToolStripMenuItem_Click(ByVal sender As System.Windows.Forms.ToolStripMenuItem, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub LanToolStripMenuItem_Click(ByVal sender As System.Windows.Forms.ToolStripMenuItem, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles LanToolStripMenuItem.DropDownItemClicked
         Language = e.ClickedItem.Text
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools", "PririRio_Language", e.ClickedItem.Text)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools", "MzUltimateBooster_Language", e.ClickedItem.Text)

@@ -272,6 +272,8 @@ Partial Public Class Main
             AboutToolStripMenuItem.Text = Node("about").InnerText
             KryptonButton3.Text = Node("exit").InnerText
         Next
+        ' The Firefox status is shown in the words that mfox now holds.
+        Load_Firefox_Tweaks()
     End Sub
     Private Sub KryptonButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton3.Click
         Me.Close() ' Exit button
