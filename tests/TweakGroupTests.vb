@@ -1,3 +1,5 @@
+Option Strict On
+
 Imports Microsoft.Win32
 Imports PririRio
 Imports Xunit

@@ -67,7 +67,7 @@ Partial Public Class Main
         'Registry Tweaks
 
         'NETWORK - Non Best Effort Limit
-        If KryptonCheckBox24.CheckState <> NETWORK_LOAD_VALS(1) Or net_txtbxs(1) Then
+        If KryptonCheckBox24.Checked <> NETWORK_LOAD_VALS(1) Or net_txtbxs(1) Then
             If KryptonCheckBox24.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows\PSched", "NonBestEffortLimit", KryptonNumericUpDown11.Value, Microsoft.Win32.RegistryValueKind.DWord)
             Else
@@ -86,7 +86,7 @@ Partial Public Class Main
         End If
 
         'NETWORK - TCP Window Size
-        If KryptonCheckBox44.CheckState <> NETWORK_LOAD_VALS(2) Or net_txtbxs(2) Then
+        If KryptonCheckBox44.Checked <> NETWORK_LOAD_VALS(2) Or net_txtbxs(2) Then
             If KryptonCheckBox44.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Tcpip\Parameters", "TcpWindowSize", KryptonNumericUpDown6.Value, Microsoft.Win32.RegistryValueKind.DWord)
             Else
@@ -101,7 +101,7 @@ Partial Public Class Main
         End If
 
         'NETWORK - TCP Window Scaling
-        If KryptonCheckBox42.CheckState <> NETWORK_LOAD_VALS(3) Then
+        If KryptonCheckBox42.Checked <> NETWORK_LOAD_VALS(3) Then
             If KryptonCheckBox42.Checked = True Then
                 ' Window scaling reuses the number from KryptonNumericUpDown6, so
                 ' GlobalMaxTcpWindowSize and TcpWindowSize receive the same figure.
@@ -119,7 +119,7 @@ Partial Public Class Main
         End If
 
         'NETWORK - CTCP Congestion Provider
-        If KryptonCheckBox40.CheckState <> NETWORK_LOAD_VALS(4) Then
+        If KryptonCheckBox40.Checked <> NETWORK_LOAD_VALS(4) Then
 
             If KryptonCheckBox40.Checked = True Then
                 ' Shell starts netsh and returns without waiting, so the change may not be in
@@ -134,7 +134,7 @@ Partial Public Class Main
         End If
 
         'NETWORK - Disable Web Services on DPC
-        If kryptonCheckBox51.CheckState <> NETWORK_LOAD_VALS(5) Then
+        If kryptonCheckBox51.Checked <> NETWORK_LOAD_VALS(5) Then
             If kryptonCheckBox51.Checked = True Then
 
                 ' With the DWord kind the string "0" is converted to a number before writing.
@@ -148,7 +148,7 @@ Partial Public Class Main
         End If
 
         'NETWORK - Direct Cache Access
-        If KryptonCheckBox38.CheckState <> NETWORK_LOAD_VALS(6) Then
+        If KryptonCheckBox38.Checked <> NETWORK_LOAD_VALS(6) Then
             If KryptonCheckBox38.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Tcpip\Parameters", "EnableDCA", "1", Microsoft.Win32.RegistryValueKind.DWord)
             Else
@@ -161,7 +161,7 @@ Partial Public Class Main
         End If
 
         'NETWORK - TCP Chimney Offload
-        If KryptonCheckBox32.CheckState <> NETWORK_LOAD_VALS(7) Then
+        If KryptonCheckBox32.Checked <> NETWORK_LOAD_VALS(7) Then
             If KryptonCheckBox32.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Tcpip\Parameters", "EnableTCPA", "1", Microsoft.Win32.RegistryValueKind.DWord)
             Else
@@ -174,7 +174,7 @@ Partial Public Class Main
         End If
 
         'NETWORK - Default TTL
-        If kryptonCheckBox58.CheckState <> NETWORK_LOAD_VALS(8) Then
+        If kryptonCheckBox58.Checked <> NETWORK_LOAD_VALS(8) Then
             If kryptonCheckBox58.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Tcpip\Parameters", "DefaultTTL", "64", Microsoft.Win32.RegistryValueKind.DWord)
             Else
@@ -187,7 +187,7 @@ Partial Public Class Main
         End If
 
         'NETWORK - Negative Cache Time
-        If KryptonCheckBox39.CheckState <> NETWORK_LOAD_VALS(9) Then
+        If KryptonCheckBox39.Checked <> NETWORK_LOAD_VALS(9) Then
             If KryptonCheckBox39.Checked = True Then
                 ' The three DNS negative-cache timers are set to 0 together and deleted together
                 ' below, so they stay in step.
@@ -208,7 +208,7 @@ Partial Public Class Main
         End If
 
         'NETWORK - Service Providers E Priorities
-        If KryptonCheckBox25.CheckState <> NETWORK_LOAD_VALS(10) Then
+        If KryptonCheckBox25.Checked <> NETWORK_LOAD_VALS(10) Then
             If KryptonCheckBox25.Checked = True Then
                 ' Priorities rise from 4 to 7 in the order local, hosts, DNS, NetBT; reverting
                 ' removes all four at once.
@@ -430,7 +430,7 @@ Firefox_Revert:
 
         'Ie Check Updates
         read = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Main", "NoUpdateCheck", "no")
-        If read = "no" Then
+        If read = "yes" Then
             kryptonCheckBox52.Checked = True
         Else
             kryptonCheckBox52.Checked = False
@@ -479,7 +479,7 @@ Firefox_Revert:
     Public Sub Apply_IE_Tweaks()
 
         'Pages Transitions
-        If kryptonCheckBox49.CheckState <> IE_LOAD_VALS(1) Then
+        If kryptonCheckBox49.Checked <> IE_LOAD_VALS(1) Then
             If kryptonCheckBox49.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Main", "Page_Transitions", "0", Microsoft.Win32.RegistryValueKind.DWord)
             Else
@@ -488,7 +488,7 @@ Firefox_Revert:
         End If
 
         'Clear Type
-        If kryptonCheckBox59.CheckState <> IE_LOAD_VALS(2) Then
+        If kryptonCheckBox59.Checked <> IE_LOAD_VALS(2) Then
             If kryptonCheckBox59.Checked = True Then
                 ' No value kind is given, so these yes and no flags are written as strings.
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Main", "UseClearType", "no")
@@ -498,7 +498,7 @@ Firefox_Revert:
         End If
 
         'Ie Check updates
-        If kryptonCheckBox52.CheckState <> IE_LOAD_VALS(3) Then
+        If kryptonCheckBox52.Checked <> IE_LOAD_VALS(3) Then
             If kryptonCheckBox52.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Main", "NoUpdateCheck", "yes")
             Else
@@ -507,7 +507,7 @@ Firefox_Revert:
         End If
 
         'Radio Media
-        If KryptonCheckBox45.CheckState <> IE_LOAD_VALS(4) Then
+        If KryptonCheckBox45.Checked <> IE_LOAD_VALS(4) Then
             If KryptonCheckBox45.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Toolbar\WebBrowser", "ITBar7Position", "1", Microsoft.Win32.RegistryValueKind.DWord)
             Else
@@ -516,7 +516,7 @@ Firefox_Revert:
         End If
 
         'UseThemes
-        If kryptonCheckBox56.CheckState <> IE_LOAD_VALS(5) Then
+        If kryptonCheckBox56.Checked <> IE_LOAD_VALS(5) Then
             If kryptonCheckBox56.Checked = True Then
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Main", "UseThemes", "no")
             Else
@@ -525,11 +525,11 @@ Firefox_Revert:
         End If
 
         'ShowToolbar
-        If kryptonCheckBox55.CheckState <> IE_LOAD_VALS(6) Then
+        If kryptonCheckBox55.Checked <> IE_LOAD_VALS(6) Then
             If kryptonCheckBox55.Checked = True Then
-                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Main", "Show_ToolBar", "no")
-            Else
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Main", "Show_ToolBar", "yes")
+            Else
+                My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Main", "Show_ToolBar", "no")
             End If
         End If
 
@@ -594,7 +594,7 @@ Firefox_Revert:
         'Notifications
         read = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "TaskbarNoNotification", "0")
 
-        If read = "0" Then
+        If read = "1" Then
             KryptonCheckBox20.Checked = True
         Else
             KryptonCheckBox20.Checked = False
@@ -606,19 +606,19 @@ Firefox_Revert:
         KryptonNumericUpDown7.Value = CType(read, Integer)
         ' Convert.ToBoolean keeps only whether the number is nonzero, for example 400 gives True
         ' and 0 gives False; the count itself is not stored.
-        updown_taskbar_values(1) = Convert.ToBoolean(KryptonNumericUpDown7.Value)
+        updown_taskbar_values(2) = Convert.ToBoolean(KryptonNumericUpDown7.Value)
 
         'Taskbar Buttens
         read = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "ExtendedUIHoverTime", "0")
 
-        ' An empty or 0 hover time shows 400 instead, so updown_taskbar_values(2) records True in
+        ' An empty or 0 hover time shows 400 instead, so updown_taskbar_values(3) records True in
         ' that case.
         If read = "" Or read = "0" Then
             KryptonNumericUpDown8.Value = 400
         Else
             KryptonNumericUpDown8.Value = CType(read, Integer)
         End If
-        updown_taskbar_values(2) = Convert.ToBoolean(KryptonNumericUpDown8.Value)
+        updown_taskbar_values(3) = Convert.ToBoolean(KryptonNumericUpDown8.Value)
         'Taskbar - Miniatures Delay
         read = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "ThumbnailLivePreviewHoverTime", "0")
 
@@ -627,7 +627,7 @@ Firefox_Revert:
         Else
             KryptonNumericUpDown10.Value = CType(read, Integer)
         End If
-        updown_taskbar_values(3) = Convert.ToBoolean(KryptonNumericUpDown10.Value)
+        updown_taskbar_values(4) = Convert.ToBoolean(KryptonNumericUpDown10.Value)
 
     End Sub
 

@@ -9,7 +9,7 @@ Partial Public Class Main
     ''' </summary>
     Sub Apply_Taskbar_Tweaks()
 
-        If KryptonCheckBox43.CheckState <> TASKBAR_LOAD_VALS(1) Then
+        If KryptonCheckBox43.Checked <> TASKBAR_LOAD_VALS(1) Then
             If KryptonCheckBox43.Checked = True Then
                 ' No kind is given, so this string is stored as REG_SZ, while the blocks below
                 ' write the same name as a DWORD.
@@ -30,36 +30,35 @@ Partial Public Class Main
              "0", RegistryValueKind.DWord)
         End If
 
-        ' This block and the next run after the checkbox write above. When either flag is set, the
-        ' number field's value replaces the "200000" or "0" written there.
+        ' This block and the next write the number of flashes, which Load_Taskbar_Tweaks reads into
+        ' KryptonNumericUpDown9.
         If radio_taskbar_changed(2) = True Then
             My.Computer.Registry.SetValue _
-               ("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundLockTimeout",
+               ("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundFlashCount",
                 KryptonNumericUpDown9.Value.ToString, RegistryValueKind.DWord)
         End If
 
         If updown_taskbar_values(1) = True Then
             My.Computer.Registry.SetValue _
-                ("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundLockTimeout",
+                ("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundFlashCount",
                 KryptonNumericUpDown9.Value.ToString, RegistryValueKind.DWord)
         End If
 
 
-        ' This is inverted: checked writes 0 and unchecked writes 1.
-        If KryptonCheckBox41.CheckState <> TASKBAR_LOAD_VALS(2) Then
+        If KryptonCheckBox41.Checked <> TASKBAR_LOAD_VALS(2) Then
             If KryptonCheckBox41.Checked = True Then
                 My.Computer.Registry.SetValue _
                 ("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced",
-                 "TaskbarSmallIcons", "0", RegistryValueKind.DWord)
+                 "TaskbarSmallIcons", "1", RegistryValueKind.DWord)
             Else
                 My.Computer.Registry.SetValue _
                 ("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced",
-                 "TaskbarSmallIcons", "1", RegistryValueKind.DWord)
+                 "TaskbarSmallIcons", "0", RegistryValueKind.DWord)
             End If
         End If
 
 
-        If KryptonCheckBox20.CheckState <> TASKBAR_LOAD_VALS(3) Then
+        If KryptonCheckBox20.Checked <> TASKBAR_LOAD_VALS(3) Then
             If KryptonCheckBox20.Checked = True Then
                 My.Computer.Registry.SetValue _
                 ("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer",
@@ -272,7 +271,7 @@ Handles KryptonNumericUpDown9.ValueChanged
     ''' </summary>
     Sub Apply_Aero_Tweaks()
 
-        If KryptonCheckBox23.CheckState <> AERO_LOAD_VALS(1) Then
+        If KryptonCheckBox23.Checked <> AERO_LOAD_VALS(1) Then
             If KryptonCheckBox23.Checked = True Then
                 My.Computer.Registry.SetValue _
                    ("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\DWM", "EnableMachineCheck", "0",
@@ -285,7 +284,7 @@ Handles KryptonNumericUpDown9.ValueChanged
         End If
 
 
-        If KryptonCheckBox37.CheckState <> AERO_LOAD_VALS(2) Then
+        If KryptonCheckBox37.Checked <> AERO_LOAD_VALS(2) Then
             If KryptonCheckBox37.Checked = True Then
                 My.Computer.Registry.SetValue _
                     ("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\DWM", "Animations", "0",
@@ -297,7 +296,7 @@ Handles KryptonNumericUpDown9.ValueChanged
             End If
         End If
 
-        If KryptonCheckBox53.CheckState <> AERO_LOAD_VALS(3) Then
+        If KryptonCheckBox53.Checked <> AERO_LOAD_VALS(3) Then
             If KryptonCheckBox53.Checked = True Then
                 My.Computer.Registry.SetValue _
                      ("HKEY_CURRENT_USER\Control Panel\Desktop", "WindowArrangementActive", "0",
@@ -309,7 +308,7 @@ Handles KryptonNumericUpDown9.ValueChanged
             End If
         End If
 
-        If KryptonCheckBox46.CheckState <> AERO_LOAD_VALS(4) Then
+        If KryptonCheckBox46.Checked <> AERO_LOAD_VALS(4) Then
             If KryptonCheckBox46.Checked = True Then
                 My.Computer.Registry.SetValue _
                ("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\DWM", "Glass", "0",
@@ -321,7 +320,7 @@ Handles KryptonNumericUpDown9.ValueChanged
             End If
         End If
 
-        If KryptonCheckBox47.CheckState <> AERO_LOAD_VALS(5) Then
+        If KryptonCheckBox47.Checked <> AERO_LOAD_VALS(5) Then
             If KryptonCheckBox47.Checked = True Then
                 My.Computer.Registry.SetValue _
                    ("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\DWM", "Blur", "0",
@@ -333,7 +332,7 @@ Handles KryptonNumericUpDown9.ValueChanged
             End If
         End If
 
-        If KryptonCheckBox48.CheckState <> AERO_LOAD_VALS(6) Then
+        If KryptonCheckBox48.Checked <> AERO_LOAD_VALS(6) Then
             If KryptonCheckBox48.Checked = True Then
                 My.Computer.Registry.SetValue _
                       ("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\DWM", "UseAlternateButtons", "1",
@@ -345,7 +344,7 @@ Handles KryptonNumericUpDown9.ValueChanged
             End If
         End If
 
-        If KryptonCheckBox57.CheckState <> AERO_LOAD_VALS(7) Then
+        If KryptonCheckBox57.Checked <> AERO_LOAD_VALS(7) Then
             If KryptonCheckBox57.Checked = True Then
                 My.Computer.Registry.SetValue _
                      ("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\DWM", "AnimationsShiftKey", "1",

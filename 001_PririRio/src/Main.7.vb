@@ -11,7 +11,7 @@ Partial Public Class Main
     ''' checkbox names.
     ''' </summary>
     Sub Apply_Context_Tweaks()
-        If Not KryptonCheckBox54.CheckState = CONTEXT_LOAD_VALS(1) Then
+        If Not KryptonCheckBox54.Checked = CONTEXT_LOAD_VALS(1) Then
             If KryptonCheckBox54.Checked Then
                 ' SetValue with a full path creates any missing keys. The default value of the
                 ' verb key is the menu caption, and the default value of its command subkey is
@@ -28,7 +28,7 @@ Partial Public Class Main
                 Catch : End Try
             End If
         End If
-        If Not KryptonCheckBox61.CheckState = CONTEXT_LOAD_VALS(2) Then
+        If Not KryptonCheckBox61.Checked = CONTEXT_LOAD_VALS(2) Then
             If KryptonCheckBox61.Checked Then
                 My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\SystemFileAssociations\text\shell\Clipboard", "", con_strs(2))
                 My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\SystemFileAssociations\text\shell\Clipboard\command", "", "cmd.exe /c type ""%1"" |clip.exe")
@@ -40,7 +40,7 @@ Partial Public Class Main
                 Catch : End Try
             End If
         End If
-        If Not KryptonCheckBox66.CheckState = CONTEXT_LOAD_VALS(3) Then
+        If Not KryptonCheckBox66.Checked = CONTEXT_LOAD_VALS(3) Then
             If KryptonCheckBox66.Checked Then
                 My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Directory\shell\cmd", "", con_strs(3))
                 ' In the Directory verb, %V is the selected folder path. The trailing backslash is
@@ -54,7 +54,7 @@ Partial Public Class Main
                 Catch : End Try
             End If
         End If
-        If Not KryptonCheckBox62.CheckState = CONTEXT_LOAD_VALS(4) Then
+        If Not KryptonCheckBox62.Checked = CONTEXT_LOAD_VALS(4) Then
             If KryptonCheckBox62.Checked Then
                 ' A context-menu handler is registered by the mere presence of a key named after
                 ' its CLSID, so no values are written.
@@ -70,7 +70,7 @@ Partial Public Class Main
                 Catch : End Try
             End If
         End If
-        If Not KryptonCheckBox63.CheckState = CONTEXT_LOAD_VALS(5) Then
+        If Not KryptonCheckBox63.Checked = CONTEXT_LOAD_VALS(5) Then
             If KryptonCheckBox63.Checked Then
                 Using subkey As RegistryKey = My.Computer.Registry.ClassesRoot.OpenSubKey("AllFilesystemObjects\shellex\ContextMenuHandlers", True)
                     subkey.CreateSubKey("{C2FBB631-2971-11D1-A18C-00C04FD75D13}", RegistryKeyPermissionCheck.Default)
@@ -83,7 +83,7 @@ Partial Public Class Main
                 Catch : End Try
             End If
         End If
-        If Not KryptonCheckBox64.CheckState = CONTEXT_LOAD_VALS(6) Then
+        If Not KryptonCheckBox64.Checked = CONTEXT_LOAD_VALS(6) Then
             If KryptonCheckBox64.Checked Then
                 ' The verb key is named runas, so Explorer requests elevation before running the
                 ' command. The file and folder variants are written separately.
@@ -112,7 +112,7 @@ Partial Public Class Main
                 Catch : End Try
             End If
         End If
-        If Not KryptonCheckBox60.CheckState = CONTEXT_LOAD_VALS(7) Then
+        If Not KryptonCheckBox60.Checked = CONTEXT_LOAD_VALS(7) Then
             If KryptonCheckBox60.Checked Then
                 My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Drive\shell\runas", "", con_strs(5))
                 My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Drive\shell\runas\command", "", "defrag %1 -v")
@@ -200,7 +200,7 @@ Partial Public Class Main
     ''' Load treats a missing value as "0", so the result reads back as unchecked.
     ''' </summary>
     Sub Apply_NET_Security_Tweaks()
-        If Not KryptonCheckBox69.CheckState = NET_SECURITY_LOAD_VALS(1) Then
+        If Not KryptonCheckBox69.Checked = NET_SECURITY_LOAD_VALS(1) Then
             If KryptonCheckBox69.Checked Then
                 ' The string "1" with RegistryValueKind.DWord is stored as the integer 1. CStr of
                 ' that later gives "1", which matches the load test.
@@ -216,7 +216,7 @@ Partial Public Class Main
                 End Using
             End If
         End If
-        If Not KryptonCheckBox68.CheckState = NET_SECURITY_LOAD_VALS(2) Then
+        If Not KryptonCheckBox68.Checked = NET_SECURITY_LOAD_VALS(2) Then
             If KryptonCheckBox68.Checked Then
                 My.Computer.Registry.SetValue(
                 "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Network",
@@ -228,7 +228,7 @@ Partial Public Class Main
                 End Using
             End If
         End If
-        If Not KryptonCheckBox70.CheckState = NET_SECURITY_LOAD_VALS(3) Then
+        If Not KryptonCheckBox70.Checked = NET_SECURITY_LOAD_VALS(3) Then
             If KryptonCheckBox70.Checked Then
                 My.Computer.Registry.SetValue(
                 "HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows NT\Terminal Services",
@@ -242,7 +242,7 @@ Partial Public Class Main
         End If
         ' The two values are always written together and deleted together, matching the
         ' both-must-be-1 test at load.
-        If Not KryptonCheckBox67.CheckState = NET_SECURITY_LOAD_VALS(4) Then
+        If Not KryptonCheckBox67.Checked = NET_SECURITY_LOAD_VALS(4) Then
             If KryptonCheckBox67.Checked Then
                 ' Writes under HKEY_LOCAL_MACHINE need the process to run elevated. Without
                 ' elevation, SetValue throws.
@@ -260,7 +260,7 @@ Partial Public Class Main
                 End Using
             End If
         End If
-        If Not KryptonCheckBox71.CheckState = NET_SECURITY_LOAD_VALS(5) Then
+        If Not KryptonCheckBox71.Checked = NET_SECURITY_LOAD_VALS(5) Then
             If KryptonCheckBox71.Checked Then
                 My.Computer.Registry.SetValue(
                 "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Lsa",
@@ -272,7 +272,7 @@ Partial Public Class Main
                 End Using
             End If
         End If
-        If Not KryptonCheckBox73.CheckState = NET_SECURITY_LOAD_VALS(6) Then
+        If Not KryptonCheckBox73.Checked = NET_SECURITY_LOAD_VALS(6) Then
             If KryptonCheckBox73.Checked Then
                 My.Computer.Registry.SetValue(
                 "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer",
@@ -284,7 +284,7 @@ Partial Public Class Main
                 End Using
             End If
         End If
-        If Not KryptonCheckBox72.CheckState = NET_SECURITY_LOAD_VALS(7) Then
+        If Not KryptonCheckBox72.Checked = NET_SECURITY_LOAD_VALS(7) Then
             If KryptonCheckBox72.Checked Then
                 My.Computer.Registry.SetValue(
                 "HKEY_CURRENT_USER\Software\Microsoft\MediaPlayer\Preferences\HME",
