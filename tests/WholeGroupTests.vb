@@ -15,8 +15,6 @@ Public Class WholeGroupTests
     Const FileSystem As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\FileSystem"
     Const IE As String = "HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Main"
     Const InternetSettings As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Internet Settings"
-    Const Desktop As String = "HKEY_CURRENT_USER\Control Panel\Desktop"
-    Const Advanced As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced"
     Const DWM As String = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\DWM"
     Const LanmanServer As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\services\LanmanServer\Parameters"
 
