@@ -21,10 +21,10 @@ Public Class ContentValues
 
     Public Property Heading As String
         Get
-            Return owner.Text
+            Return Text
         End Get
         Set(value As String)
-            owner.Text = value
+            Text = value
         End Set
     End Property
 
