@@ -36,8 +36,7 @@ Friend Module Program
     End Sub
 
     ''' <summary>
-    ''' Shows the program's main window and waits until its worker has loaded the settings, then
-    ''' loads them once more with the translation in place, as the tests' registry holds them.
+    ''' Shows the program's main window and waits until its worker has loaded the settings.
     ''' </summary>
     Public Function Open_Main() As Main
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
@@ -45,7 +44,6 @@ Friend Module Program
         form.Show()
         Pump_Until(Function() Not form.BackgroundWorker1.IsBusy)
         Application.DoEvents()
-        form.Get_Tweaks()
         Return form
     End Function
 

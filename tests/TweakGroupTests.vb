@@ -120,6 +120,18 @@ Public Class TweakGroupTests
     End Sub
 
     <Fact>
+    Public Sub Apply_Without_A_Change_Keeps_The_Prefetch_Choices_Loaded_At_Start()
+        Registry.SetValue(MemoryManagement & "\PrefetchParameters", "EnablePrefetcher", 2, RegistryValueKind.DWord)
+        Registry.SetValue(MemoryManagement & "\PrefetchParameters", "EnableSuperfetch", 3, RegistryValueKind.DWord)
+        Dim form As Main = Open_Main()
+        Using New Message_Box_Answerer(DialogResult.Cancel)
+            form.KryptonButton2.PerformClick()
+        End Using
+        Assert.Equal(2, Read(MemoryManagement & "\PrefetchParameters", "EnablePrefetcher"))
+        Assert.Equal(3, Read(MemoryManagement & "\PrefetchParameters", "EnableSuperfetch"))
+    End Sub
+
+    <Fact>
     Public Sub System_Security_Group_Loads_And_Applies()
         Registry.SetValue(Policies & "\System", "DisableTaskMgr", 1, RegistryValueKind.DWord)
         Registry.SetValue(Policies & "\Explorer", "NoFolderOptions", 1, RegistryValueKind.DWord)

@@ -18,12 +18,6 @@ Partial Public Class Main
             ' before the form closes.
             Me.Close()
             Exit Sub
-        Else
-
-            ' The worker loads images and the current settings off the UI thread. It starts before
-            ' the language is read, so the loaders do not depend on the translation.
-            BackgroundWorker1.RunWorkerAsync()
-
         End If
 
         ' The default is returned only when the value is missing. If the key itself is missing,
@@ -39,6 +33,10 @@ Partial Public Class Main
         ' Fills common_strs, which the first-start prompt indexes, so this must come before any
         ' text is shown.
         Load_Translation()
+
+        ' The worker loads images and the current settings off the UI thread. It starts after the
+        ' language is read, because the loaders select items of the combo boxes that it fills.
+        BackgroundWorker1.RunWorkerAsync()
 
         Try
             Load_CPU_Tweaks()
