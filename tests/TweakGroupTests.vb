@@ -57,15 +57,19 @@ Public Class TweakGroupTests
         Registry.SetValue(Desktop, "HungAppTimeout", "3000")
         Registry.SetValue(Advanced, "Start_PowerButtonAction", 4, RegistryValueKind.DWord)
         Dim form As Main = Open_Main()
-        Assert.Equal(3, form.KryptonTrackBar4.Value)
-        Assert.Equal("3 sec", form.KryptonLabel8.Text)
+        ' Each row of the panel: the slider and the seconds beside the text of its wait.
+        Assert.Equal(3, form.KryptonTrackBar2.Value)
+        Assert.Equal("3 sec", form.KryptonLabel10.Text)
         Assert.Equal("Restart", form.KryptonComboBox4.Text)
 
         form.KryptonTrackBar3.Value = 9
+        form.KryptonTrackBar4.Value = 15
+        Assert.Equal({"9 sec", "15 sec"}, {form.KryptonLabel8.Text, form.KryptonLabel9.Text})
         form.KryptonComboBox4.SelectedIndex = 3
         form.KryptonCheckBox27.Checked = True
         form.Apply_Shutdown_Tweaks()
         Assert.Equal("9000", Read(Desktop, "WaitToKillAppTimeout"))
+        Assert.Equal("15000", Read("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control", "WaitToKillServiceTimeout"))
         Assert.Equal(512, Read(Advanced, "Start_PowerButtonAction"))
         Assert.Equal(1, Read(MemoryManagement, "ClearPageFileAtShutdown"))
         Assert.Equal("3000", Read(Desktop, "HungAppTimeout"))
@@ -152,7 +156,7 @@ Public Class TweakGroupTests
     <Fact>
     Public Sub A_Change_Before_The_Values_Are_Loaded_Is_Not_Applied()
         Dim form As New Main()
-        form.KryptonTrackBar4.Value = 7
+        form.KryptonTrackBar2.Value = 7
         form.KryptonComboBox4.Items.Add("Shut down")
         form.KryptonComboBox4.SelectedIndex = 0
         form.Apply_Shutdown_Tweaks()
