@@ -81,7 +81,7 @@ Public Class WholeGroupTests
         Registry.SetValue(Desktop, "ForegroundLockTimeout", "100000")
         Registry.SetValue(Desktop, "ForegroundFlashCount", 3, RegistryValueKind.DWord)
         Registry.SetValue(Advanced, "TaskbarSmallIcons", 1, RegistryValueKind.DWord)
-        Registry.SetValue(Advanced, "Start_JumpListItems", 10, RegistryValueKind.DWord)
+        Registry.SetValue(Advanced, "Start_JumpListItems", "10")
         Dim form As Main = Open_Main()
         Assert.True(form.KryptonCheckBox43.Checked)
         Assert.True(form.KryptonRadioButton8.Checked)
@@ -90,13 +90,22 @@ Public Class WholeGroupTests
         Assert.False(form.KryptonCheckBox20.Checked)
         Assert.Equal(10D, form.KryptonNumericUpDown7.Value)
 
-        form.KryptonNumericUpDown9.Value = 5
+        ' "Flash until clicked" writes 0, and the numbers nobody touched stay as they were.
+        form.KryptonRadioButton7.Checked = True
         form.KryptonCheckBox41.Checked = False
         form.Apply_Taskbar_Tweaks()
-        Assert.Equal(5, Read(Desktop, "ForegroundFlashCount"))
+        Assert.Equal(0, Read(Desktop, "ForegroundFlashCount"))
         Assert.Equal(0, Read(Advanced, "TaskbarSmallIcons"))
         Assert.Equal("100000", Read(Desktop, "ForegroundLockTimeout"))
+        Assert.Equal("10", Read(Advanced, "Start_JumpListItems"))
+        Assert.Null(Read(Advanced, "ExtendedUIHoverTime"))
+        Assert.Null(Read(Advanced, "ThumbnailLivePreviewHoverTime"))
         Assert.Null(Read("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "TaskbarNoNotification"))
+
+        form.KryptonRadioButton8.Checked = True
+        form.KryptonNumericUpDown9.Value = 5
+        form.Apply_Taskbar_Tweaks()
+        Assert.Equal(5, Read(Desktop, "ForegroundFlashCount"))
     End Sub
 
     <Fact>

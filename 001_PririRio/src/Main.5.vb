@@ -604,21 +604,16 @@ Firefox_Revert:
         read = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "Start_JumpListItems", "0")
 
         KryptonNumericUpDown7.Value = CType(read, Integer)
-        ' Convert.ToBoolean keeps only whether the number is nonzero, for example 400 gives True
-        ' and 0 gives False; the count itself is not stored.
-        updown_taskbar_values(2) = Convert.ToBoolean(KryptonNumericUpDown7.Value)
 
         'Taskbar Buttens
         read = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "ExtendedUIHoverTime", "0")
 
-        ' An empty or 0 hover time shows 400 instead, so updown_taskbar_values(3) records True in
-        ' that case.
+        ' An empty or 0 hover time shows 400 instead.
         If read = "" Or read = "0" Then
             KryptonNumericUpDown8.Value = 400
         Else
             KryptonNumericUpDown8.Value = CType(read, Integer)
         End If
-        updown_taskbar_values(3) = Convert.ToBoolean(KryptonNumericUpDown8.Value)
         'Taskbar - Miniatures Delay
         read = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", "ThumbnailLivePreviewHoverTime", "0")
 
@@ -627,7 +622,6 @@ Firefox_Revert:
         Else
             KryptonNumericUpDown10.Value = CType(read, Integer)
         End If
-        updown_taskbar_values(4) = Convert.ToBoolean(KryptonNumericUpDown10.Value)
 
     End Sub
 

@@ -24,7 +24,9 @@ Partial Public Class Main
         End If
 
 
-        If radio_taskbar_changed(1) = True Then
+        ' Choosing one radio button clears the other, which sets both flags, so each block writes
+        ' only for the button that is checked.
+        If radio_taskbar_changed(1) = True And KryptonRadioButton7.Checked Then
             My.Computer.Registry.SetValue _
             ("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundFlashCount",
              "0", RegistryValueKind.DWord)
@@ -32,7 +34,7 @@ Partial Public Class Main
 
         ' This block and the next write the number of flashes, which Load_Taskbar_Tweaks reads into
         ' KryptonNumericUpDown9.
-        If radio_taskbar_changed(2) = True Then
+        If radio_taskbar_changed(2) = True And KryptonRadioButton8.Checked Then
             My.Computer.Registry.SetValue _
                ("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundFlashCount",
                 KryptonNumericUpDown9.Value.ToString, RegistryValueKind.DWord)
