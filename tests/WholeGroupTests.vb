@@ -59,18 +59,22 @@ Public Class WholeGroupTests
     Public Sub Internet_Explorer_Group_Loads_And_Applies()
         Registry.SetValue(IE, "NoUpdateCheck", "yes")
         Registry.SetValue(IE, "Show_ToolBar", "yes")
+        Registry.SetValue(IE, "UseClearType", "no")
         Registry.SetValue(InternetSettings, "MaxConnectionsPerServer", 10, RegistryValueKind.DWord)
         Dim form As Main = Open_Main()
         Assert.True(form.kryptonCheckBox52.Checked)
         Assert.True(form.kryptonCheckBox55.Checked)
         Assert.True(form.kryptonCheckBox49.Checked)
+        Assert.True(form.kryptonCheckBox50.Checked)
         Assert.Equal("10", form.KryptonLabel3.Text)
 
         form.kryptonCheckBox52.Checked = False
         form.kryptonCheckBox55.Checked = False
+        form.kryptonCheckBox50.Checked = False
         form.KryptonTrackBar1.Value = 12
         form.Apply_IE_Tweaks()
         Assert.Equal("no", Read(IE, "NoUpdateCheck"))
+        Assert.Equal("yes", Read(IE, "UseClearType"))
         Assert.Equal("no", Read(IE, "Show_ToolBar"))
         Assert.Equal(12, Read(InternetSettings, "MaxConnectionsPer1_0Server"))
         Assert.Null(Read(IE, "Page_Transitions"))

@@ -422,11 +422,11 @@ Firefox_Revert:
         'Clear Type
         read = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Main", "UseClearType", "no")
         If read = "no" Then
-            kryptonCheckBox59.Checked = True
+            kryptonCheckBox50.Checked = True
         Else
-            kryptonCheckBox59.Checked = False
+            kryptonCheckBox50.Checked = False
         End If
-        IE_LOAD_VALS(2) = CType(kryptonCheckBox59.CheckState, Boolean)
+        IE_LOAD_VALS(2) = CType(kryptonCheckBox50.CheckState, Boolean)
 
         'Ie Check Updates
         read = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Main", "NoUpdateCheck", "no")
@@ -488,8 +488,8 @@ Firefox_Revert:
         End If
 
         'Clear Type
-        If kryptonCheckBox59.Checked <> IE_LOAD_VALS(2) Then
-            If kryptonCheckBox59.Checked = True Then
+        If kryptonCheckBox50.Checked <> IE_LOAD_VALS(2) Then
+            If kryptonCheckBox50.Checked = True Then
                 ' No value kind is given, so these yes and no flags are written as strings.
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Main", "UseClearType", "no")
             Else
