@@ -12,6 +12,7 @@ Friend Module Program
     Public Const Tools As String = "HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools"
     Public Const Advanced As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced"
     Public Const Desktop As String = "HKEY_CURRENT_USER\Control Panel\Desktop"
+    Public Const MemoryManagement As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management"
 
     ''' <summary>
     ''' Empties the test run's registry and marks the first start as done.

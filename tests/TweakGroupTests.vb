@@ -14,7 +14,6 @@ Public Class TweakGroupTests
     Const Winlogon As String = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion\Winlogon"
     Const Layout As String = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\OptimalLayout"
     Const Tcpip As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\Tcpip\Parameters"
-    Const MemoryManagement As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Memory Management"
     Const Policies As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies"
 
     <Fact>

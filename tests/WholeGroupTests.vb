@@ -28,13 +28,19 @@ Public Class WholeGroupTests
         Assert.True(form.KryptonCheckBox33.Checked)
         Assert.True(form.KryptonRadioButton3.Checked)
         Assert.False(form.KryptonCheckBox1.Checked)
+        Assert.False(form.KryptonCheckBox2.Checked)
 
         form.KryptonRadioButton4.Checked = True
         form.KryptonCheckBox1.Checked = True
+        form.KryptonCheckBox2.Checked = True
         form.Apply_CPU_Tweaks()
         Assert.Equal(38, Read(Priority, "Win32PrioritySeparation"))
         Assert.Equal(0, Read("HKEY_LOCAL_MACHINE\System\CurrentControlSet\Control\Session Manager", "ProcessorControl"))
         Assert.Equal("1", Read(Priority, "IRQ8Priority"))
+        ' The cache optimization writes the processor's L2 and L3 sizes, which load as ticked again.
+        Assert.True(CInt(Read(MemoryManagement, "SecondLevelDataCache")) > 0)
+        form.Get_Tweaks()
+        Assert.True(form.KryptonCheckBox2.Checked)
     End Sub
 
     <Fact>
