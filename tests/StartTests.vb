@@ -4,18 +4,27 @@ Imports Xunit
 Public Class StartTests
     Inherits Program_Test
 
+    ''' <summary>
+    ''' Also: the theme saved before the start, which the splash screen applies, is the one that the
+    ''' main window's Theme menu ticks once the splash has closed.
+    ''' </summary>
     <Fact>
     Public Sub Start_Shows_The_Splash_Then_The_Main_Window_In_English()
+        Microsoft.Win32.Registry.SetValue(Tools, "PririRio_Theme", "Sparkle - Orange")
         Dim splash_seen As Boolean
         Dim main_caption As String = Nothing
+        Dim theme_ticked As Boolean
         Dim watch As New Timer With {.Interval = 50}
         AddHandler watch.Tick,
             Sub()
                 splash_seen = splash_seen Or Application.OpenForms.OfType(Of SplashScreen1)().Any(Function(form) form.Visible)
                 Dim main As Main = Application.OpenForms.OfType(Of Main)().FirstOrDefault()
-                If main IsNot Nothing AndAlso main.Visible AndAlso Not main.BackgroundWorker1.IsBusy Then
+                If main IsNot Nothing AndAlso main.Visible AndAlso Not main.BackgroundWorker1.IsBusy AndAlso splash_seen AndAlso Not Application.OpenForms.OfType(Of SplashScreen1)().Any() Then
                     watch.Stop()
                     main_caption = main.KryptonHeader8.Text
+                    main.KryptonButton1.PerformClick()
+                    theme_ticked = main.SparkleOrangeToolStripMenuItem.Checked
+                    main.ContextMenuStrip2.Close()
                     main.Close()
                 End If
             End Sub
@@ -24,6 +33,7 @@ Public Class StartTests
         Assert.True(splash_seen)
         Assert.Equal("Windows StartUp Tweaks:", main_caption)
         Assert.Equal("Loading", Read(Tools, "PririRio_Load_Str"))
+        Assert.True(theme_ticked)
     End Sub
 
 End Class

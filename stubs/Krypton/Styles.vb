@@ -38,12 +38,22 @@ Public Enum PaletteModeManager
 End Enum
 
 ''' <summary>
-''' Stand-in for Krypton's global palette manager: it only keeps the mode that was set.
+''' Stand-in for Krypton's global palette manager: it only keeps the mode that was set, one for the
+''' whole program, whichever manager sets or reads it.
 ''' </summary>
 Public Class KryptonManager
     Inherits Component
 
+    Private Shared palette_mode As PaletteModeManager
+
     Public Property GlobalPaletteMode As PaletteModeManager
+        Get
+            Return palette_mode
+        End Get
+        Set(value As PaletteModeManager)
+            palette_mode = value
+        End Set
+    End Property
 
     Public Sub New(container As IContainer)
         container.Add(Me)
