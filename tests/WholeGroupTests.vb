@@ -100,7 +100,9 @@ Public Class WholeGroupTests
         Assert.False(form.KryptonCheckBox20.Checked)
         Assert.Equal(10D, form.KryptonNumericUpDown7.Value)
 
-        ' "Flash until clicked" writes 0, and the numbers nobody touched stay as they were.
+        ' "Flash until clicked" writes 0, even after the count was changed, and the numbers nobody
+        ' touched stay as they were.
+        form.KryptonNumericUpDown9.Value = 5
         form.KryptonRadioButton7.Checked = True
         form.KryptonCheckBox41.Checked = False
         form.Apply_Taskbar_Tweaks()
@@ -113,9 +115,9 @@ Public Class WholeGroupTests
         Assert.Null(Read("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "TaskbarNoNotification"))
 
         form.KryptonRadioButton8.Checked = True
-        form.KryptonNumericUpDown9.Value = 5
+        form.KryptonNumericUpDown9.Value = 6
         form.Apply_Taskbar_Tweaks()
-        Assert.Equal(5, Read(Desktop, "ForegroundFlashCount"))
+        Assert.Equal(6, Read(Desktop, "ForegroundFlashCount"))
     End Sub
 
     <Fact>

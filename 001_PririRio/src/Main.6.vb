@@ -33,14 +33,14 @@ Partial Public Class Main
         End If
 
         ' This block and the next write the number of flashes, which Load_Taskbar_Tweaks reads into
-        ' KryptonNumericUpDown9.
+        ' KryptonNumericUpDown9, and only while its radio button is checked.
         If radio_taskbar_changed(2) = True And KryptonRadioButton8.Checked Then
             My.Computer.Registry.SetValue _
                ("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundFlashCount",
                 KryptonNumericUpDown9.Value.ToString, RegistryValueKind.DWord)
         End If
 
-        If updown_taskbar_values(1) = True Then
+        If updown_taskbar_values(1) = True And KryptonRadioButton8.Checked Then
             My.Computer.Registry.SetValue _
                 ("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundFlashCount",
                 KryptonNumericUpDown9.Value.ToString, RegistryValueKind.DWord)
