@@ -36,4 +36,19 @@ Public Class StartTests
         Assert.True(theme_ticked)
     End Sub
 
+    ''' <summary>
+    ''' With the check that Windows makes under a debugger, a control touched from another thread
+    ''' throws, so a box that the worker loads stays as the designer left it.
+    ''' </summary>
+    <Fact>
+    Public Sub The_Worker_Loads_The_Settings_On_The_Window_Thread()
+        Microsoft.Win32.Registry.SetValue(Advanced, "TaskbarSmallIcons", 1, Microsoft.Win32.RegistryValueKind.DWord)
+        Control.CheckForIllegalCrossThreadCalls = True
+        Try
+            Assert.True(Open_Main().KryptonCheckBox41.Checked)
+        Finally
+            Control.CheckForIllegalCrossThreadCalls = False
+        End Try
+    End Sub
+
 End Class

@@ -34,8 +34,9 @@ Partial Public Class Main
         ' text is shown.
         Load_Translation()
 
-        ' The worker loads images and the current settings off the UI thread. It starts after the
-        ' language is read, because the loaders select items of the combo boxes that it fills.
+        ' The worker has the UI thread load images and the current settings once this method has
+        ' returned. It starts after the language is read, because the loaders select items of the
+        ' combo boxes that it fills.
         BackgroundWorker1.RunWorkerAsync()
 
         Try
@@ -135,9 +136,10 @@ Partial Public Class Main
         Catch
         End Try
 
-        ' This call is not wrapped. An exception here ends Get_Tweaks, skips the loaders below it,
-        ' and, when run from the worker, ends DoWork.
-        Load_Context_Tweaks()
+        Try
+            Load_Context_Tweaks()
+        Catch
+        End Try
 
         Try
             Load_NET_Security_Tweaks()
@@ -224,12 +226,14 @@ Partial Public Class Main
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
 
+        ' Each loader runs on the window's thread, and DoWork waits for it. Invoke is not used,
+        ' because under Mono it runs the loader here while the form is still being created.
         ' Load_Images is not wrapped, so a missing image index ends DoWork before any settings are
         ' loaded.
-        Load_Images()
+        EndInvoke(BeginInvoke(New MethodInvoker(AddressOf Load_Images)))
 
-        Get_Tweaks()
-        Load_Mz_Utilities_Icons()
+        EndInvoke(BeginInvoke(New MethodInvoker(AddressOf Get_Tweaks)))
+        EndInvoke(BeginInvoke(New MethodInvoker(AddressOf Load_Mz_Utilities_Icons)))
 
     End Sub
 
