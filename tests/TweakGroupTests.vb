@@ -100,6 +100,16 @@ Public Class TweakGroupTests
     End Sub
 
     <Fact>
+    Public Sub Unticking_The_Bandwidth_Limit_With_No_Policy_Key_Writes_Nothing()
+        Dim form As Main = Open_Main()
+        form.KryptonCheckBox24.Checked = True
+        form.KryptonNumericUpDown11.Value = 30
+        form.KryptonCheckBox24.Checked = False
+        form.Apply_Network_Tweaks()
+        Assert.Null(Registry.LocalMachine.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows\PSched"))
+    End Sub
+
+    <Fact>
     Public Sub Memory_Group_Loads_And_Applies()
         Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer", "AlwaysUnloadDLL", 1, RegistryValueKind.DWord)
         Registry.SetValue(MemoryManagement & "\PrefetchParameters", "EnablePrefetcher", 3, RegistryValueKind.DWord)

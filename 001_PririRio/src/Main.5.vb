@@ -76,8 +76,8 @@ Partial Public Class Main
                 Using rkey As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Policies\Microsoft\Windows\PSched", True)
 
                     ' Passing False means no exception when the value is already absent, so
-                    ' reverting an unset value does nothing.
-                    rkey.DeleteValue("NonBestEffortLimit", False)
+                    ' reverting an unset value does nothing; a missing policy key is skipped too.
+                    If rkey IsNot Nothing Then rkey.DeleteValue("NonBestEffortLimit", False)
 
                 End Using
 
@@ -101,7 +101,7 @@ Partial Public Class Main
         End If
 
         'NETWORK - TCP Window Scaling
-        If KryptonCheckBox42.Checked <> NETWORK_LOAD_VALS(3) Then
+        If KryptonCheckBox42.Checked <> NETWORK_LOAD_VALS(3) Or net_txtbxs(2) Then
             If KryptonCheckBox42.Checked = True Then
                 ' Window scaling reuses the number from KryptonNumericUpDown6, so
                 ' GlobalMaxTcpWindowSize and TcpWindowSize receive the same figure.
@@ -293,9 +293,11 @@ Partial Public Class Main
             ' Any output line with ctcp in all lower or all upper case counts as enabled; a mixed
             ' form such as "Ctcp" does not match.
             If read.Contains("ctcp") Or read.Contains("CTCP") Then
+                cmd.Dispose()
                 Return True
             End If
         End While
+        cmd.Dispose()
         Return False
     End Function
 
@@ -354,14 +356,16 @@ Firefox_Revert:
 
             Try
 
-                ' An exception stops the loop and is swallowed, so later user.js files may remain;
-                ' the message below is shown either way.
+                ' An exception stops the loop, so later user.js files may remain, and the failure
+                ' message is shown.
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(firefox_folder, FileIO.SearchOption.SearchAllSubDirectories, "user.js")
                     File.Delete(foundFile)
                 Next
 
-            Catch : End Try
-            KryptonMessageBox.Show(mfox(10), "Gartalin 7 Optimizer", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                KryptonMessageBox.Show(mfox(10), "Gartalin 7 Optimizer", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Catch
+                KryptonMessageBox.Show(mfox(11), "Gartalin 7 Optimizer", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End Try
 
 
         Else
