@@ -118,6 +118,11 @@ Public Class WholeGroupTests
         form.KryptonNumericUpDown9.Value = 6
         form.Apply_Taskbar_Tweaks()
         Assert.Equal(6, Read(Desktop, "ForegroundFlashCount"))
+
+        ' The lock timeout that the box writes is a number, as Windows reads it.
+        form.KryptonCheckBox43.Checked = False
+        form.Apply_Taskbar_Tweaks()
+        Assert.Equal(0, Read(Desktop, "ForegroundLockTimeout"))
     End Sub
 
     <Fact>
@@ -152,7 +157,9 @@ Public Class WholeGroupTests
 
         form.KryptonCheckBox54.Checked = True
         form.KryptonCheckBox62.Checked = True
+        form.KryptonCheckBox64.Checked = True
         form.Apply_Context_Tweaks()
+        Assert.Equal("cmd.exe /c takeown /f ""%1"" && icacls ""%1"" /grant administrators:F", Read("HKEY_CLASSES_ROOT\*\shell\runas\command", ""))
         Assert.Equal("Copy folder contents to clipboard", Read("HKEY_CLASSES_ROOT\Folder\shell\copylist", ""))
         Assert.NotNull(Registry.ClassesRoot.OpenSubKey("AllFilesystemObjects\shellex\ContextMenuHandlers\{C2FBB630-2971-11D1-A18C-00C04FD75D13}"))
         Assert.Equal("Open command window here", Read("HKEY_CLASSES_ROOT\Directory\shell\cmd", ""))

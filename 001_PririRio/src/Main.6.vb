@@ -11,15 +11,14 @@ Partial Public Class Main
 
         If KryptonCheckBox43.Checked <> TASKBAR_LOAD_VALS(1) Then
             If KryptonCheckBox43.Checked = True Then
-                ' No kind is given, so this string is stored as REG_SZ, while the blocks below
-                ' write the same name as a DWORD.
+                ' Stored as a DWORD, the kind that Windows reads for this name.
                 My.Computer.Registry.SetValue _
                 ("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundLockTimeout",
-                 "200000")
+                 "200000", RegistryValueKind.DWord)
             Else
                 My.Computer.Registry.SetValue _
                 ("HKEY_CURRENT_USER\Control Panel\Desktop", "ForegroundLockTimeout",
-                 "0")
+                 "0", RegistryValueKind.DWord)
             End If
         End If
 
@@ -528,7 +527,7 @@ Handles KryptonNumericUpDown9.ValueChanged
 
             CONTEXT_LOAD_VALS(6) = KryptonCheckBox64.CheckState
 
-            key_name.Close()
+            If key_name IsNot Nothing Then key_name.Close()
             reg_key_VA.Close()
         Catch
 

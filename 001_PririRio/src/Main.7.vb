@@ -59,7 +59,7 @@ Partial Public Class Main
                 ' A context-menu handler is registered by the mere presence of a key named after
                 ' its CLSID, so no values are written.
                 Using subkey As RegistryKey = My.Computer.Registry.ClassesRoot.OpenSubKey("AllFilesystemObjects\shellex\ContextMenuHandlers", True)
-                    subkey.CreateSubKey("{C2FBB630-2971-11D1-A18C-00C04FD75D13}", RegistryKeyPermissionCheck.Default)
+                    subkey.CreateSubKey("{C2FBB630-2971-11D1-A18C-00C04FD75D13}", RegistryKeyPermissionCheck.Default).Close()
                 End Using
             Else
                 Try
@@ -73,7 +73,7 @@ Partial Public Class Main
         If Not KryptonCheckBox63.Checked = CONTEXT_LOAD_VALS(5) Then
             If KryptonCheckBox63.Checked Then
                 Using subkey As RegistryKey = My.Computer.Registry.ClassesRoot.OpenSubKey("AllFilesystemObjects\shellex\ContextMenuHandlers", True)
-                    subkey.CreateSubKey("{C2FBB631-2971-11D1-A18C-00C04FD75D13}", RegistryKeyPermissionCheck.Default)
+                    subkey.CreateSubKey("{C2FBB631-2971-11D1-A18C-00C04FD75D13}", RegistryKeyPermissionCheck.Default).Close()
                 End Using
             Else
                 Try
@@ -89,16 +89,16 @@ Partial Public Class Main
                 ' command. The file and folder variants are written separately.
                 My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\*\shell\runas", "", con_strs(4))
                 My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\*\shell\runas", "NoWorkingDirectory", "")
-                My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\*\shell\runas\command", "", "cmd.exe /c takeown /f \""%1\"" && icacls \""%1\"" /grant administrators:F")
+                My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\*\shell\runas\command", "", "cmd.exe /c takeown /f ""%1"" && icacls ""%1"" /grant administrators:F")
                 ' IsolatedCommand repeats the default command exactly. Keep the two strings in
                 ' step when changing either.
-                My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\*\shell\runas\command", "IsolatedCommand", "cmd.exe /c takeown /f \""%1\"" && icacls \""%1\"" /grant administrators:F")
+                My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\*\shell\runas\command", "IsolatedCommand", "cmd.exe /c takeown /f ""%1"" && icacls ""%1"" /grant administrators:F")
                 My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Directory\shell\runas", "", con_strs(4))
                 My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Directory\shell\runas", "NoWorkingDirectory", "")
                 ' The folder variant adds /r /d y and /t so ownership and the grant apply to
                 ' everything beneath the folder, not just the folder itself.
-                My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Directory\shell\runas\command", "", "cmd.exe /c takeown /f \""%1\"" /r /d y && icacls \""%1\"" /grant administrators:F /t")
-                My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Directory\shell\runas\command", "IsolatedCommand", "cmd.exe /c takeown /f \""%1\"" /r /d y && icacls \""%1\"" /grant administrators:F /t")
+                My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Directory\shell\runas\command", "", "cmd.exe /c takeown /f ""%1"" /r /d y && icacls ""%1"" /grant administrators:F /t")
+                My.Computer.Registry.SetValue("HKEY_CLASSES_ROOT\Directory\shell\runas\command", "IsolatedCommand", "cmd.exe /c takeown /f ""%1"" /r /d y && icacls ""%1"" /grant administrators:F /t")
             Else
                 Try
                     ' Both runas trees sit in one Try. The first deletion is attempted before the
