@@ -172,7 +172,7 @@ Partial Public Class Main
         ' Arguments are joined with " -", as in "-ProductName -ProductVersion -English". The
         ' window is hidden, and Wait is True, so this form stops responding until the updater
         ' exits.
-        Shell(Application.StartupPath + "\MzUltimateToolsUpdater.exe -" + Application.ProductName + " -" + Application.ProductVersion + " -" + Language, AppWinStyle.Hide, True)
+        Shell("""" + Application.StartupPath + "\MzUltimateToolsUpdater.exe"" -" + Application.ProductName + " -" + Application.ProductVersion + " -" + Language, AppWinStyle.Hide, True)
     End Sub
     Private Sub KryptonButton1_Options(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
         ' The menu opens at the button's top-left corner, in the button's own coordinates.
