@@ -712,10 +712,10 @@ Partial Class Main
         Me.Taskbar_Button.Size = New System.Drawing.Size(185, 32)
         Me.Taskbar_Button.TabIndex = 0
         Me.Taskbar_Button.Values.Text = "Taskbar Tweaks"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
+        InitializeSubmenusAndUtilities()
+        InitializeInternetAndMemoryPanels()
+        InitializePerformanceAndSecurityPanels()
+        InitializeCustomizationAndSystemPanels()
+        InitializeFirefoxPanelAndMenu()
     End Sub
 End Class

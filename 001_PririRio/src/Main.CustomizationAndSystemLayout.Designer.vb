@@ -5,7 +5,7 @@ Partial Class Main
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeCustomizationAndSystemPanels()
         Me.KryptonCheckBox62.Values.Text = "Add 'Copy To' option in files and folders context menu"
         Me.KryptonCheckBox63.Anchor = System.Windows.Forms.AnchorStyles.Left
         Me.KryptonCheckBox63.LabelStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.NormalPanel

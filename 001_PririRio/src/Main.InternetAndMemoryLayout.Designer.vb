@@ -5,7 +5,7 @@ Partial Class Main
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeInternetAndMemoryPanels()
         Me.TableLayoutPanel15.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 14.28571!))
         Me.TableLayoutPanel15.Size = New System.Drawing.Size(526, 254)
         Me.TableLayoutPanel15.TabIndex = 17
