@@ -289,7 +289,7 @@ Partial Class Main
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.ContextMenuStrip2 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.LanToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GuageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ThemeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Office2010BlueToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Office2010BlackToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Office2010SilverToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()

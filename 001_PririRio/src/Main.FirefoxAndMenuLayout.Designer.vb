@@ -420,7 +420,7 @@ Partial Class Main
         'ContextMenuStrip2
         '
         Me.ContextMenuStrip2.Font = New System.Drawing.Font("Segoe UI", 9.0!)
-        Me.ContextMenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LanToolStripMenuItem, Me.GuageToolStripMenuItem, Me.ToolStripSeparator5, Me.CheckForUpdatesToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.ContextMenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LanToolStripMenuItem, Me.ThemeToolStripMenuItem, Me.ToolStripSeparator5, Me.CheckForUpdatesToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.ContextMenuStrip2.Name = "ContextMenuStrip2"
         Me.ContextMenuStrip2.Size = New System.Drawing.Size(171, 98)
         '
@@ -431,13 +431,13 @@ Partial Class Main
         Me.LanToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
         Me.LanToolStripMenuItem.Text = "Language"
         '
-        'GuageToolStripMenuItem
+        'ThemeToolStripMenuItem
         '
-        Me.GuageToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Office2010BlueToolStripMenuItem, Me.Office2010BlackToolStripMenuItem, Me.Office2010SilverToolStripMenuItem, Me.ToolStripSeparator9, Me.Office2007BlueToolStripMenuItem, Me.Office2007BlackToolStripMenuItem, Me.Office2007SilverToolStripMenuItem, Me.ToolStripSeparator7, Me.SparkleOrangeToolStripMenuItem, Me.SparklePurpleToolStripMenuItem, Me.SparkleToolStripMenuItem, Me.ToolStripSeparator8, Me.Office2003ToolStripMenuItem, Me.ProfessionalSystemToolStripMenuItem})
-        Me.GuageToolStripMenuItem.Image = My.Resources.Resources.Window_Style
-        Me.GuageToolStripMenuItem.Name = "GuageToolStripMenuItem"
-        Me.GuageToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
-        Me.GuageToolStripMenuItem.Text = "Theme"
+        Me.ThemeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Office2010BlueToolStripMenuItem, Me.Office2010BlackToolStripMenuItem, Me.Office2010SilverToolStripMenuItem, Me.ToolStripSeparator9, Me.Office2007BlueToolStripMenuItem, Me.Office2007BlackToolStripMenuItem, Me.Office2007SilverToolStripMenuItem, Me.ToolStripSeparator7, Me.SparkleOrangeToolStripMenuItem, Me.SparklePurpleToolStripMenuItem, Me.SparkleToolStripMenuItem, Me.ToolStripSeparator8, Me.Office2003ToolStripMenuItem, Me.ProfessionalSystemToolStripMenuItem})
+        Me.ThemeToolStripMenuItem.Image = My.Resources.Resources.Window_Style
+        Me.ThemeToolStripMenuItem.Name = "ThemeToolStripMenuItem"
+        Me.ThemeToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
+        Me.ThemeToolStripMenuItem.Text = "Theme"
         '
         'Office2010BlueToolStripMenuItem
         '

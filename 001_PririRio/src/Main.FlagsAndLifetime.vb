@@ -17,7 +17,7 @@ Partial Public Class Main
     ''' </summary>
     Dim CPU_LOAD_VALS(10) As Boolean
     Dim HDD_LOAD_VALS(10) As Boolean
-    Dim MEMORY_LAOD_VALS(10) As Boolean
+    Dim MEMORY_LOAD_VALS(10) As Boolean
     Dim prefetch_vals(2) As Boolean
     Dim CORE_LOAD_VALS(10) As Boolean
     Dim STARTUP_LOAD_VALS(10) As Boolean

@@ -155,8 +155,8 @@ Partial Public Class Main
             KryptonCheckBox68.Checked = False
         End If
         NET_SECURITY_LOAD_VALS(2) = CBool(KryptonCheckBox68.CheckState)
-        Dim AllowRemoteDesktop As String = CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows NT\Terminal Services", "fDenyTSConnections", "0"))
-        If AllowRemoteDesktop = "1" Then
+        Dim DenyRemoteDesktop As String = CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\Microsoft\Windows NT\Terminal Services", "fDenyTSConnections", "0"))
+        If DenyRemoteDesktop = "1" Then
             KryptonCheckBox70.Checked = True
         Else
             KryptonCheckBox70.Checked = False

@@ -90,7 +90,7 @@ Partial Public Class Main
     ''' The clicked item's caption is stored unchanged as the theme value for every tool in the
     ''' suite, so all tools share one theme. Registry.SetValue creates the key if it is missing.
     ''' </summary>
-    Private Sub Change_Theme(ByVal sender As System.Windows.Forms.ToolStripMenuItem, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles GuageToolStripMenuItem.DropDownItemClicked
+    Private Sub Change_Theme(ByVal sender As System.Windows.Forms.ToolStripMenuItem, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles ThemeToolStripMenuItem.DropDownItemClicked
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools", "PririRio_Theme", e.ClickedItem.Text)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools", "MzUltimateBooster_Theme", e.ClickedItem.Text)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Gartalin Ultimate Tools", "MzCPUAccelerator_Theme", e.ClickedItem.Text)

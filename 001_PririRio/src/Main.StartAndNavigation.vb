@@ -253,21 +253,21 @@ Partial Public Class Main
     ''' Each sub-category handler brings its panel forward and keeps exactly one button of its group
     ''' checked.
     ''' </summary>
-    Private Sub KryptonCheckButton8_HDD(ByVal sender As Object, ByVal e As System.EventArgs) Handles HDD_Button.Click
+    Private Sub HDD_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HDD_Button.Click
         HDD_Tweaks.BringToFront()
         CPU_Button.Checked = False
         HDD_Button.Checked = True
         Memory_Button.Checked = False
     End Sub
 
-    Private Sub KryptonCheckButton7_CPU(ByVal sender As Object, ByVal e As System.EventArgs) Handles CPU_Button.Click
+    Private Sub CPU_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CPU_Button.Click
         CPU_Panel.BringToFront()
         CPU_Button.Checked = True
         HDD_Button.Checked = False
         Memory_Button.Checked = False
     End Sub
 
-    Private Sub KryptonCheckButton9_RAM(ByVal sender As Object, ByVal e As System.EventArgs) Handles Memory_Button.Click
+    Private Sub Memory_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Memory_Button.Click
         Memory_Panel.BringToFront()
         CPU_Button.Checked = False
         HDD_Button.Checked = False
@@ -339,7 +339,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub KryptStartUp_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartUp_Button.Click
+    Private Sub StartUp_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartUp_Button.Click
 
         StartUp_Panel.BringToFront()
         Core_Button.Checked = False

@@ -267,7 +267,7 @@ Partial Public Class Main
             Win_Utilities_Button.Text = Node("wint").InnerText
             KryptonButton8.Text = Node("ucp").InnerText
             LanToolStripMenuItem.Text = Node("lang").InnerText
-            GuageToolStripMenuItem.Text = Node("thm").InnerText
+            ThemeToolStripMenuItem.Text = Node("thm").InnerText
             CheckForUpdatesToolStripMenuItem.Text = Node("upd").InnerText
             AboutToolStripMenuItem.Text = Node("about").InnerText
             KryptonButton3.Text = Node("exit").InnerText
