@@ -5,7 +5,7 @@ Imports System.IO
 Partial Public Class Main
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub Main_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
         System.Diagnostics.Process.GetCurrentProcess.PriorityBoostEnabled = True
 
@@ -48,7 +48,7 @@ Partial Public Class Main
         KryptonCheckButton1.PerformClick()
     End Sub
 
-    Private Sub me_shown() Handles Me.Shown
+    Private Sub Main_Shown() Handles Me.Shown
 
         Dim formval As Integer
 
